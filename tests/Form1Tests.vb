@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 ''' <summary>
 ''' One test for each job of the quiz, run through Form1 as the program shows it.
 ''' </summary>
